@@ -1,0 +1,30 @@
+Public Class HauptFrm
+
+    Private Sub HauptFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MessorteTableAdapter.Fill(DAS5DatabaseDataSet.Messorte)
+        MessungenTableAdapter.Fill(DAS5DatabaseDataSet.Messungen)
+        ' The grids are bound once the tables are filled: under Mono a bound DataGridView does not
+        ' show the rows that Fill loads.
+        MessorteDataGridView.DataSource = MessorteBindingSource
+        MessungenDataGridView.DataSource = MessungenBindingSource
+    End Sub
+
+    Private Sub MessgeraetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MessgeraetToolStripMenuItem.Click
+        ' Both dialogs dispose themselves when they close, so each showing needs a new instance.
+        Dim dialog As New MessgeraetFrm()
+        dialog.ShowDialog(Me)
+    End Sub
+
+    Private Sub EigeneDatenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EigeneDatenToolStripMenuItem.Click
+        Dim dialog As New EigeneDatenFrm()
+        dialog.ShowDialog(Me)
+    End Sub
+
+    Private Sub SpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click
+        Me.Validate()
+        MessorteBindingSource.EndEdit()
+        MessungenBindingSource.EndEdit()
+        MessorteTableAdapter.Update(DAS5DatabaseDataSet.Messorte)
+        MessungenTableAdapter.Update(DAS5DatabaseDataSet.Messungen)
+    End Sub
+End Class
