@@ -22,6 +22,9 @@ Public Class HauptFrm
 
     Private Sub SpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click
         Me.Validate()
+        ' Under Mono Validate does not end the grids' edits, so a cell still being typed in is ended here.
+        MessorteDataGridView.EndEdit()
+        MessungenDataGridView.EndEdit()
         MessorteBindingSource.EndEdit()
         MessungenBindingSource.EndEdit()
         MessorteTableAdapter.Update(DAS5DatabaseDataSet.Messorte)

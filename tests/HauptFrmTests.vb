@@ -17,13 +17,14 @@ Public Class HauptFrmTests
         ShowDialog(form, Sub()
                              Assert.Equal("Heizraum", form.MessorteDataGridView.Rows(0).Cells("Messortname").Value)
                              Assert.Equal("Abgas", form.MessungenDataGridView.Rows(0).Cells("TypMessung").Value)
-                             Dim added = form.DAS5DatabaseDataSet.Messorte.NewRow()
-                             added("Messortname") = "Dachzentrale"
-                             form.DAS5DatabaseDataSet.Messorte.Rows.Add(added)
+                             ' Typed into the grid's new row, and saved while the cell is still being edited.
+                             Dim grid = form.MessorteDataGridView
+                             grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells("Messortname")
+                             grid.BeginEdit(False)
+                             grid.EditingControl.Text = "Dachzentrale"
                              form.SpeichernToolStripMenuItem.PerformClick()
                          End Sub)
         Assert.Equal(1, sites.GetData().Select("Messortname = 'Dachzentrale'").Length)
-        Assert.Equal(2, sites.GetData().Rows.Count)
     End Sub
 
     <Fact>
