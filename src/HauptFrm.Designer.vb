@@ -25,6 +25,8 @@ Partial Class HauptFrm
         Me.components = New System.ComponentModel.Container()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NeuerMessortToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NeueMessungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SpeichernToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EinstellungenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MessgeraetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -63,9 +65,19 @@ Partial Class HauptFrm
         '
         'DateiToolStripMenuItem
         '
-        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SpeichernToolStripMenuItem})
+        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeuerMessortToolStripMenuItem, Me.NeueMessungToolStripMenuItem, Me.SpeichernToolStripMenuItem})
         Me.DateiToolStripMenuItem.Name = "DateiToolStripMenuItem"
         Me.DateiToolStripMenuItem.Text = "&Datei"
+        '
+        'NeuerMessortToolStripMenuItem
+        '
+        Me.NeuerMessortToolStripMenuItem.Name = "NeuerMessortToolStripMenuItem"
+        Me.NeuerMessortToolStripMenuItem.Text = "Neuer &Messort"
+        '
+        'NeueMessungToolStripMenuItem
+        '
+        Me.NeueMessungToolStripMenuItem.Name = "NeueMessungToolStripMenuItem"
+        Me.NeueMessungToolStripMenuItem.Text = "Neue Messu&ng"
         '
         'SpeichernToolStripMenuItem
         '
@@ -118,6 +130,7 @@ Partial Class HauptFrm
         '
         'MessorteDataGridView
         '
+        Me.MessorteDataGridView.AllowUserToAddRows = False
         Me.MessorteDataGridView.AutoGenerateColumns = True
         Me.MessorteDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MessorteDataGridView.Name = "MessorteDataGridView"
@@ -134,6 +147,7 @@ Partial Class HauptFrm
         '
         'MessungenDataGridView
         '
+        Me.MessungenDataGridView.AllowUserToAddRows = False
         Me.MessungenDataGridView.AutoGenerateColumns = True
         Me.MessungenDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MessungenDataGridView.Name = "MessungenDataGridView"
@@ -182,6 +196,8 @@ Partial Class HauptFrm
     End Sub
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeuerMessortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeueMessungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EinstellungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MessgeraetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
