@@ -72,18 +72,24 @@ Public Class EigeneDatenFrm
 
     If MyImage IsNot Nothing Then
       ' The old bitmap is released before a new one is loaded, because a Bitmap built from a path
-      ' keeps that file open while it lives.
+      ' keeps that file open while it lives. The preview lets go of it first, so it never shows a
+      ' released bitmap.
+      PictureBox1.Image = Nothing
       MyImage.Dispose()
     End If
 
     ' StretchImage fills the box and does not keep the logo's aspect ratio.
     PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
 
-    ' An empty or missing path makes File.Exists false, so the preview and the stored path stay as
-    ' they were.
+    ' An empty or missing path makes File.Exists false, and a file that is no readable image makes
+    ' New Bitmap throw; either way the preview stays empty and the stored path as it was.
     If File.Exists(LogoPathTextBox.Text) Then
 
-      MyImage = New Bitmap(LogoPathTextBox.Text)
+      Try
+        MyImage = New Bitmap(LogoPathTextBox.Text)
+      Catch ex As ArgumentException
+        Return
+      End Try
       PictureBox1.Image = MyImage
       ' The path goes into the settings as soon as the preview loads, so Cancel does not take it
       ' back.

@@ -69,17 +69,28 @@ Public Class EigeneDatenFrmTests
         End Using
         Globals.LogoPath = image
         Dim form As New EigeneDatenFrm()
+        Dim noImage = image & ".txt"
+        File.WriteAllText(noImage, "kein Bild")
         ShowDialog(form, Sub()
                              Assert.NotNull(form.PictureBox1.Image)
                              Assert.Equal(8, form.PictureBox1.Image.Width)
+                             Assert.Equal(image, DAS51.My.Settings.MyLogoPath)
+                             ' A chosen file that is no image empties the preview, which then repaints.
+                             form.LogoPathTextBox.Text = noImage
+                             GetType(EigeneDatenFrm).GetMethod("BildAktualisieren", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, Nothing)
+                             Assert.Null(form.PictureBox1.Image)
+                             form.Refresh()
+                             Assert.Equal(image, DAS51.My.Settings.MyLogoPath)
                          End Sub)
-        Assert.Equal(image, DAS51.My.Settings.MyLogoPath)
 
         DAS51.My.Settings.MyLogoPath = "gespeichert.png"
         Globals.LogoPath = image & ".fehlt"
         form = New EigeneDatenFrm()
-        ShowDialog(form, Sub() Assert.Null(form.PictureBox1.Image))
-        Assert.Equal("gespeichert.png", DAS51.My.Settings.MyLogoPath)
+        ShowDialog(form, Sub()
+                             Assert.Null(form.PictureBox1.Image)
+                             Assert.Equal("gespeichert.png", DAS51.My.Settings.MyLogoPath)
+                         End Sub)
         File.Delete(image)
+        File.Delete(noImage)
     End Sub
 End Class
