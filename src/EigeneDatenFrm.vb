@@ -5,7 +5,9 @@ Public Class EigeneDatenFrm
   Private MyImage As Bitmap
 
   Private Sub EigeneDatenFrm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-    ' The form is disposed after closing, so this instance cannot be shown again.
+    ' The form is disposed after closing, so this instance cannot be shown again. The preview's
+    ' bitmap is released with it, so the logo file is not kept open.
+    If MyImage IsNot Nothing Then MyImage.Dispose()
     Dispose()
   End Sub
 
@@ -39,7 +41,8 @@ Public Class EigeneDatenFrm
 
 
   Private Sub EigeneDatenFrm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
+    ' The preview may have put a new path into the settings; closing without OK sets it back.
+    My.Settings.MyLogoPath = LogoPath
   End Sub
 
 
@@ -91,8 +94,8 @@ Public Class EigeneDatenFrm
         Return
       End Try
       PictureBox1.Image = MyImage
-      ' The path goes into the settings as soon as the preview loads, so Cancel does not take it
-      ' back.
+      ' The path goes into the settings as soon as the preview loads; FormClosing sets it to
+      ' LogoPath, which only OK changes.
       My.Settings.MyLogoPath = LogoPathTextBox.Text
 
 

@@ -10,20 +10,20 @@ Public Class MessgeraetFrm
 
         ' Lists the PnP entities of one device class, so only devices of that class are matched
         ' against the port names.
-        Dim mos As New ManagementObjectSearcher("Select * from Win32_PnPEntity Where ClassGuid='{4D36E978-E325-11CE-BFC1-08002BE10318}'")
-        Dim moc As ManagementObjectCollection = mos.Get
+        Using mos As New ManagementObjectSearcher("Select * from Win32_PnPEntity Where ClassGuid='{4D36E978-E325-11CE-BFC1-08002BE10318}'"), moc As ManagementObjectCollection = mos.Get
 
-        For Each mo As Management.ManagementObject In moc
-            ss = CStr(mo.Item("Name"))
-            For Each p In ports
-                ' Only PnP names ending in "(COMx)" for an existing port are kept, so a port
-                ' without such an entry is left out. A second match for the same port makes Add
-                ' throw, and Load then falls back to the plain port list.
-                If ss.EndsWith(String.Format("({0})", p)) Then
-                    result.Add(p, ss)
-                End If
+            For Each mo As Management.ManagementObject In moc
+                ss = CStr(mo.Item("Name"))
+                For Each p In ports
+                    ' Only PnP names ending in "(COMx)" for an existing port are kept, so a port
+                    ' without such an entry is left out. A second match for the same port makes Add
+                    ' throw, and Load then falls back to the plain port list.
+                    If ss.EndsWith(String.Format("({0})", p)) Then
+                        result.Add(p, ss)
+                    End If
+                Next
             Next
-        Next
+        End Using
         Return result
     End Function
     ''' <summary>
