@@ -58,113 +58,113 @@ Partial Class EigeneDatenFrm
     'Label1
     '
     resources.ApplyResources(Me.Label1, "Label1")
-    Me.Label1.ImageKey = My.Resources.Resources.Value00
+    Me.Label1.ImageKey = My.Resources.Resources.EmptyText
     Me.Label1.Name = "Label1"
-    Me.ToolTip.SetToolTip(Me.Label1, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label1, My.Resources.Resources.EmptyText)
     '
     'Label2
     '
     resources.ApplyResources(Me.Label2, "Label2")
-    Me.Label2.ImageKey = My.Resources.Resources.Value00
+    Me.Label2.ImageKey = My.Resources.Resources.EmptyText
     Me.Label2.Name = "Label2"
-    Me.ToolTip.SetToolTip(Me.Label2, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label2, My.Resources.Resources.EmptyText)
     '
     'Label3
     '
     resources.ApplyResources(Me.Label3, "Label3")
-    Me.Label3.ImageKey = My.Resources.Resources.Value00
+    Me.Label3.ImageKey = My.Resources.Resources.EmptyText
     Me.Label3.Name = "Label3"
-    Me.ToolTip.SetToolTip(Me.Label3, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label3, My.Resources.Resources.EmptyText)
     '
     'Label4
     '
     resources.ApplyResources(Me.Label4, "Label4")
-    Me.Label4.ImageKey = My.Resources.Resources.Value00
+    Me.Label4.ImageKey = My.Resources.Resources.EmptyText
     Me.Label4.Name = "Label4"
-    Me.ToolTip.SetToolTip(Me.Label4, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label4, My.Resources.Resources.EmptyText)
     '
     'Label5
     '
     resources.ApplyResources(Me.Label5, "Label5")
-    Me.Label5.ImageKey = My.Resources.Resources.Value00
+    Me.Label5.ImageKey = My.Resources.Resources.EmptyText
     Me.Label5.Name = "Label5"
-    Me.ToolTip.SetToolTip(Me.Label5, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label5, My.Resources.Resources.EmptyText)
     '
     'Label6
     '
     resources.ApplyResources(Me.Label6, "Label6")
-    Me.Label6.ImageKey = My.Resources.Resources.Value00
+    Me.Label6.ImageKey = My.Resources.Resources.EmptyText
     Me.Label6.Name = "Label6"
-    Me.ToolTip.SetToolTip(Me.Label6, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label6, My.Resources.Resources.EmptyText)
     '
     'Label7
     '
     resources.ApplyResources(Me.Label7, "Label7")
-    Me.Label7.ImageKey = My.Resources.Resources.Value00
+    Me.Label7.ImageKey = My.Resources.Resources.EmptyText
     Me.Label7.Name = "Label7"
-    Me.ToolTip.SetToolTip(Me.Label7, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label7, My.Resources.Resources.EmptyText)
     '
     'CompanyTextBox
     '
     resources.ApplyResources(Me.CompanyTextBox, "CompanyTextBox")
     Me.CompanyTextBox.Name = "CompanyTextBox"
-    Me.ToolTip.SetToolTip(Me.CompanyTextBox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.CompanyTextBox, My.Resources.Resources.EmptyText)
     '
     'Label8
     '
     resources.ApplyResources(Me.Label8, "Label8")
-    Me.Label8.ImageKey = My.Resources.Resources.Value00
+    Me.Label8.ImageKey = My.Resources.Resources.EmptyText
     Me.Label8.Name = "Label8"
-    Me.ToolTip.SetToolTip(Me.Label8, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label8, My.Resources.Resources.EmptyText)
     '
     'StreetTextBox
     '
     resources.ApplyResources(Me.StreetTextBox, "StreetTextBox")
     Me.StreetTextBox.Name = "StreetTextBox"
-    Me.ToolTip.SetToolTip(Me.StreetTextBox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.StreetTextBox, My.Resources.Resources.EmptyText)
     '
     'TowntextBox
     '
     resources.ApplyResources(Me.TowntextBox, "TowntextBox")
     Me.TowntextBox.Name = "TowntextBox"
-    Me.ToolTip.SetToolTip(Me.TowntextBox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.TowntextBox, My.Resources.Resources.EmptyText)
     '
     'PhoneTextbox
     '
     resources.ApplyResources(Me.PhoneTextbox, "PhoneTextbox")
     Me.PhoneTextbox.Name = "PhoneTextbox"
-    Me.ToolTip.SetToolTip(Me.PhoneTextbox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.PhoneTextbox, My.Resources.Resources.EmptyText)
     '
     'FaxTextbox
     '
     resources.ApplyResources(Me.FaxTextbox, "FaxTextbox")
     Me.FaxTextbox.Name = "FaxTextbox"
-    Me.ToolTip.SetToolTip(Me.FaxTextbox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.FaxTextbox, My.Resources.Resources.EmptyText)
     '
     'MobileTextbox
     '
     resources.ApplyResources(Me.MobileTextbox, "MobileTextbox")
     Me.MobileTextbox.Name = "MobileTextbox"
-    Me.ToolTip.SetToolTip(Me.MobileTextbox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.MobileTextbox, My.Resources.Resources.EmptyText)
     '
     'EMailTextbox
     '
     resources.ApplyResources(Me.EMailTextbox, "EMailTextbox")
     Me.EMailTextbox.Name = "EMailTextbox"
-    Me.ToolTip.SetToolTip(Me.EMailTextbox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.EMailTextbox, My.Resources.Resources.EmptyText)
     '
     'HomepageTextBox
     '
     resources.ApplyResources(Me.HomepageTextBox, "HomepageTextBox")
     Me.HomepageTextBox.Name = "HomepageTextBox"
-    Me.ToolTip.SetToolTip(Me.HomepageTextBox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.HomepageTextBox, My.Resources.Resources.EmptyText)
     '
     'Label9
     '
     resources.ApplyResources(Me.Label9, "Label9")
-    Me.Label9.ImageKey = My.Resources.Resources.Value00
+    Me.Label9.ImageKey = My.Resources.Resources.EmptyText
     Me.Label9.Name = "Label9"
-    Me.ToolTip.SetToolTip(Me.Label9, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label9, My.Resources.Resources.EmptyText)
     '
     'PictureBox1
     '
@@ -172,47 +172,47 @@ Partial Class EigeneDatenFrm
     Me.PictureBox1.BackColor = System.Drawing.Color.Transparent
     Me.PictureBox1.Name = "PictureBox1"
     Me.PictureBox1.TabStop = False
-    Me.ToolTip.SetToolTip(Me.PictureBox1, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.PictureBox1, My.Resources.Resources.EmptyText)
     '
     'FileButton
     '
     resources.ApplyResources(Me.FileButton, "FileButton")
-    Me.FileButton.ImageKey = My.Resources.Resources.Value00
+    Me.FileButton.ImageKey = My.Resources.Resources.EmptyText
     Me.FileButton.Name = "FileButton"
-    Me.ToolTip.SetToolTip(Me.FileButton, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.FileButton, My.Resources.Resources.EmptyText)
     Me.FileButton.UseVisualStyleBackColor = True
     '
     'OpenFileDialog
     '
     Me.OpenFileDialog.FileName = "OpenFileDialog1"
     resources.ApplyResources(Me.OpenFileDialog, "OpenFileDialog")
-    Me.OpenFileDialog.Title = My.Resources.Resources.Value00
+    Me.OpenFileDialog.Title = My.Resources.Resources.EmptyText
     '
     'LogoPathTextBox
     '
     resources.ApplyResources(Me.LogoPathTextBox, "LogoPathTextBox")
     Me.LogoPathTextBox.Name = "LogoPathTextBox"
-    Me.ToolTip.SetToolTip(Me.LogoPathTextBox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.LogoPathTextBox, My.Resources.Resources.EmptyText)
     '
     'Label10
     '
     resources.ApplyResources(Me.Label10, "Label10")
-    Me.Label10.ImageKey = My.Resources.Resources.Value00
+    Me.Label10.ImageKey = My.Resources.Resources.EmptyText
     Me.Label10.Name = "Label10"
-    Me.ToolTip.SetToolTip(Me.Label10, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label10, My.Resources.Resources.EmptyText)
     '
     'TechnikerTextBox
     '
     resources.ApplyResources(Me.TechnikerTextBox, "TechnikerTextBox")
     Me.TechnikerTextBox.Name = "TechnikerTextBox"
-    Me.ToolTip.SetToolTip(Me.TechnikerTextBox, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.TechnikerTextBox, My.Resources.Resources.EmptyText)
     '
     'DefaultButton
     '
     resources.ApplyResources(Me.DefaultButton, "DefaultButton")
-    Me.DefaultButton.ImageKey = My.Resources.Resources.Value00
+    Me.DefaultButton.ImageKey = My.Resources.Resources.EmptyText
     Me.DefaultButton.Name = "DefaultButton"
-    Me.ToolTip.SetToolTip(Me.DefaultButton, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.DefaultButton, My.Resources.Resources.EmptyText)
     Me.DefaultButton.UseVisualStyleBackColor = True
     '
     'ToolTip
@@ -227,25 +227,25 @@ Partial Class EigeneDatenFrm
     'OK_Button
     '
     resources.ApplyResources(Me.OK_Button, "OK_Button")
-    Me.OK_Button.ImageKey = My.Resources.Resources.Value00
+    Me.OK_Button.ImageKey = My.Resources.Resources.EmptyText
     Me.OK_Button.Name = "OK_Button"
-    Me.ToolTip.SetToolTip(Me.OK_Button, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.OK_Button, My.Resources.Resources.EmptyText)
     Me.OK_Button.UseVisualStyleBackColor = True
     '
     'CANCEL_Button
     '
     resources.ApplyResources(Me.CANCEL_Button, "CANCEL_Button")
-    Me.CANCEL_Button.ImageKey = My.Resources.Resources.Value00
+    Me.CANCEL_Button.ImageKey = My.Resources.Resources.EmptyText
     Me.CANCEL_Button.Name = "CANCEL_Button"
-    Me.ToolTip.SetToolTip(Me.CANCEL_Button, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.CANCEL_Button, My.Resources.Resources.EmptyText)
     Me.CANCEL_Button.UseVisualStyleBackColor = True
     '
     'Label11
     '
     resources.ApplyResources(Me.Label11, "Label11")
-    Me.Label11.ImageKey = My.Resources.Resources.Value00
+    Me.Label11.ImageKey = My.Resources.Resources.EmptyText
     Me.Label11.Name = "Label11"
-    Me.ToolTip.SetToolTip(Me.Label11, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me.Label11, My.Resources.Resources.EmptyText)
     '
     'EigeneDatenFrm
     '
@@ -281,7 +281,7 @@ Partial Class EigeneDatenFrm
     Me.MaximizeBox = False
     Me.MinimizeBox = False
     Me.Name = "EigeneDatenFrm"
-    Me.ToolTip.SetToolTip(Me, My.Resources.Resources.Value00)
+    Me.ToolTip.SetToolTip(Me, My.Resources.Resources.EmptyText)
     CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
     Me.ResumeLayout(False)
     Me.PerformLayout()

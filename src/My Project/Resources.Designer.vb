@@ -139,9 +139,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized string similar to .
         '''</summary>
-        Friend ReadOnly Property Value00() As String
+        Friend ReadOnly Property EmptyText() As String
             Get
-                Return ResourceManager.GetString("Value00", resourceCulture)
+                Return ResourceManager.GetString("EmptyText", resourceCulture)
             End Get
         End Property
     End Module
