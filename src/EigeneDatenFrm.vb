@@ -51,7 +51,7 @@ Public Class EigeneDatenFrm
     ' FilterIndex counts from 1, so 1 selects "Alle Bilder"; "*.jp*g" matches both .jpg and .jpeg.
     With OpenFileDialog
       'Filter definieren
-      .Filter = ("Alle Bilder|*.bmp;*.png;*.gif;*.jp*g" & ("|Bitmaps (*.bmp)|*.bmp" & ("|PNG (*.png)|*.png" & ("|JPEG (*.jp*g)|*.jp*g" & "|GIF (*.gif)|*.gif"))))
+      .Filter = "Alle Bilder|*.bmp;*.png;*.gif;*.jp*g" & "|Bitmaps (*.bmp)|*.bmp" & "|PNG (*.png)|*.png" & "|JPEG (*.jp*g)|*.jp*g" & "|GIF (*.gif)|*.gif"
       'Vorauswahl für die Anzeige im Dialog (hier alle Bilder)
       .FilterIndex = 1
       'Dem Filenamen einen Text zuweisen - wird als default im Dialog angezeigt"
